@@ -47,17 +47,17 @@ Public Class FormularioTests
     <Fact>
     Public Sub EntrarConClaveDevuelveOkClienteYConexion()
         IO.File.WriteAllText(clave, baseDatos)
-        Dim f As New frmPresentacionNube("SA.Talteto")
-        AddHandler f.Shown, Sub() f.BeginInvoke(New Action(Sub() Entrar(f, "ana@x.es", "secreta")))
-        Assert.Equal(DialogResult.OK, f.ShowDialog())
-        Assert.Equal(1L, f.idCliente)
-        Dim cadena As New Data.Common.DbConnectionStringBuilder() With {.ConnectionString = f.conexion}
-        Assert.Equal("Microsoft.Ace.OLEDB.12.0", cadena("Provider"))
-        Assert.Equal(baseDatos, cadena("Data Source"))
-        Assert.Equal("SA.Talteto", cadena("Initial Catalog"))
-        Assert.Equal("ana@x.es", cadena("User Id"))
-        Assert.Equal("secreta", cadena("Password"))
-        f.Dispose()
+        Using f As New frmPresentacionNube("SA.Talteto")
+            AddHandler f.Shown, Sub() f.BeginInvoke(New Action(Sub() Entrar(f, "ana@x.es", "secreta")))
+            Assert.Equal(DialogResult.OK, f.ShowDialog())
+            Assert.Equal(1L, f.idCliente)
+            Dim cadena As New Data.Common.DbConnectionStringBuilder() With {.ConnectionString = f.conexion}
+            Assert.Equal("Microsoft.Ace.OLEDB.12.0", cadena("Provider"))
+            Assert.Equal(baseDatos, cadena("Data Source"))
+            Assert.Equal("SA.Talteto", cadena("Initial Catalog"))
+            Assert.Equal("ana@x.es", cadena("User Id"))
+            Assert.Equal("secreta", cadena("Password"))
+        End Using
     End Sub
 
     <Fact>
