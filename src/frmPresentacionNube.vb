@@ -111,6 +111,7 @@ Public Class frmPresentacionNube
         Dim b As New System.Drawing.Drawing2D.LinearGradientBrush(New System.Drawing.Point(left, top), New System.Drawing.Point(left, top + altura), oColorInicial, oColorFinal)
 
         e.Graphics.FillRectangle(b, left, top, ancho, altura)
+        b.Dispose()
 
         top = top + altura + 10
     End Sub
@@ -141,6 +142,7 @@ Public Class frmPresentacionNube
         Dim b As New System.Drawing.Drawing2D.LinearGradientBrush(New System.Drawing.Point(left, top), New System.Drawing.Point(left, top + altura), oColorInicial, oColorFinal)
 
         e.Graphics.FillRectangle(b, left, top, ancho, altura)
+        b.Dispose()
 
         top = top + altura + 10
     End Sub
@@ -354,7 +356,7 @@ Public Class frmPresentacionNube
     ''' Shown fires after Load, so this focus request comes after the one made in Cargar.
     ''' </summary>
     Private Sub AlCargarForm(sender As Object, e As EventArgs) Handles MyBase.Shown
-        Me.txt_Email.Focus()
+        Me.txtEMail.Focus()
     End Sub
 
     Private Sub TxTServerTextChanged(sender As Object, e As EventArgs) Handles txtEMail.TextChanged
