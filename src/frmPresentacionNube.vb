@@ -127,7 +127,7 @@ Public Class frmPresentacionNube
     ''' <summary>
     ''' Uses the reverse of PanelPaint's gradient: white at the top fading to frPanel0's colour.
     ''' </summary>
-    Private Sub frTrajetas(sender As Object, e As PaintEventArgs) Handles frPanel2.Paint, frPanel0.Paint, frError.Paint
+    Private Sub TarjetasPaint(sender As Object, e As PaintEventArgs) Handles frPanel2.Paint, frPanel0.Paint, frError.Paint
         Dim top As Integer = 0
         Dim left As Integer = 0
 
@@ -185,7 +185,7 @@ Public Class frmPresentacionNube
     ''' Moves on to the registration fields and stops the cycle, since its images are no longer
     ''' visible.
     ''' </summary>
-    Private Sub RellanarUsuarioNuevo(sender As Object, e As EventArgs) Handles Button3.Click
+    Private Sub RellenarUsuarioNuevo(sender As Object, e As EventArgs) Handles Button3.Click
         frPanel1.Visible = False
         frPanel2.Visible = True
         tmrNubes.Enabled = False
@@ -212,7 +212,7 @@ Public Class frmPresentacionNube
     ''' A valid address unlocks the repeat box, and an empty one locks it again. An invalid
     ''' non-empty address only shows the hint; it does not relock a box that is already unlocked.
     ''' </summary>
-    Private Sub txtEMail_TextChanged(sender As Object, e As EventArgs) Handles txt_Email.TextChanged
+    Private Sub txt_Email_TextChanged(sender As Object, e As EventArgs) Handles txt_Email.TextChanged
         If txt_Email.Text.Length > 0 Then
             If ValidarEmail(txt_Email.Text) Then
                 txt_email2.ReadOnly = False
@@ -359,14 +359,14 @@ Public Class frmPresentacionNube
         Me.txtEMail.Focus()
     End Sub
 
-    Private Sub TxTServerTextChanged(sender As Object, e As EventArgs) Handles txtEMail.TextChanged
+    Private Sub txtEMail_TextChanged(sender As Object, e As EventArgs) Handles txtEMail.TextChanged
 
     End Sub
 
     ''' <summary>
     ''' Only swaps the panels back; the entered e-mail and password are kept for another attempt.
     ''' </summary>
-    Private Sub ReinentarConexion(sender As Object, e As EventArgs) Handles cmdVolverAIntentar.Click
+    Private Sub ReintentarConexion(sender As Object, e As EventArgs) Handles cmdVolverAIntentar.Click
         frError.Visible = False
         frPanel0.Visible = True
     End Sub
