@@ -294,7 +294,7 @@ Public Class frmPresentacionNube
 
     End Sub
 
-    Private Function ValidarPassword(ByVal titulo As String, ByVal password As String) As Boolean
+    Private Function ValidarPassword(ByVal email As String, ByVal password As String) As Boolean
 
         Dim comprobar As Boolean = False
 
@@ -306,7 +306,7 @@ Public Class frmPresentacionNube
     ''' Any exception, including a failed file read or a failed Open, is caught here. It shows
     ''' frError and returns False, so the caller only sees True or False.
     ''' </summary>
-    Private Function SeguridadUsuario(ByVal servidor As String, ByVal titulo As String, ByVal password As String) As Boolean
+    Private Function SeguridadUsuario(ByVal servidor As String, ByVal email As String, ByVal password As String) As Boolean
         Dim resu As Boolean = False
         Try
             If IO.File.Exists(Application.StartupPath & "\key.wlx") Then
@@ -317,7 +317,7 @@ Public Class frmPresentacionNube
                 cadena.Provider = "Microsoft.Ace.OLEDB.12.0"
                 cadena.DataSource = servidor
                 cadena("Initial Catalog") = Me.miNombrePrograma
-                cadena("User Id") = titulo
+                cadena("User Id") = email
                 cadena("Password") = password
                 Me.conexion = cadena.ConnectionString
 
