@@ -112,8 +112,6 @@ Public Class frmPresentacionNube
 
         e.Graphics.FillRectangle(b, left, top, ancho, altura)
         b.Dispose()
-
-        top = top + altura + 10
     End Sub
 
     ''' <summary>
@@ -143,8 +141,6 @@ Public Class frmPresentacionNube
 
         e.Graphics.FillRectangle(b, left, top, ancho, altura)
         b.Dispose()
-
-        top = top + altura + 10
     End Sub
 
     ''' <summary>
@@ -296,9 +292,7 @@ Public Class frmPresentacionNube
 
     Private Function ValidarPassword(ByVal email As String, ByVal password As String) As Boolean
 
-        Dim comprobar As Boolean = False
-
-        Return comprobar
+        Return False
 
     End Function
 
@@ -376,9 +370,8 @@ Public Class frmPresentacionNube
     ''' every later sign-in attempt goes straight to frError.
     ''' </summary>
     Private Sub CerrarPrograma(sender As Object, e As EventArgs) Handles cmdVolverAAccess.Click
-        Dim sMsg As String = "Se encontro un problema en el acceso a UK y a la conexión con la Nube." + Chr(13) + "¿Quiere intentar de nuevo o cerrar " + Me.miNombrePrograma + "?"
-        Dim tmp = MsgBox(sMsg, MsgBoxStyle.YesNo, Me.miNombrePrograma)
-        If tmp = vbYes Then
+        Dim sMsg As String = "Se encontro un problema en el acceso a UK y a la conexión con la Nube." + vbCr + "¿Quiere intentar de nuevo o cerrar " + Me.miNombrePrograma + "?"
+        If MsgBox(sMsg, MsgBoxStyle.YesNo, Me.miNombrePrograma) = vbYes Then
             If IO.File.Exists(Application.StartupPath & "\key.wlx") Then
                 IO.File.Delete(Application.StartupPath & "\key.wlx")
             End If
